@@ -113,18 +113,18 @@ Public Class ConveniosDataSetTests
         loaded.ReadXml(stream)
         AssertTwoConvenios(loaded.Convenios)
 
-        Dim dsSerializer As New XmlSerializer(GetType(ConveniosDataSet))
-        Dim writer As New StringWriter()
-        dsSerializer.Serialize(writer, TwoConvenios())
-        AssertTwoConvenios(CType(dsSerializer.Deserialize(New StringReader(writer.ToString())), ConveniosDataSet).Convenios)
-
+        AssertTwoConvenios(XmlSerializerRoundTrip(TwoConvenios()).Convenios)
         Dim alone As New ConveniosDataSet.ConveniosDataTable()
         AddTwoConvenios(alone)
-        Dim tableSerializer As New XmlSerializer(GetType(ConveniosDataSet.ConveniosDataTable))
-        writer = New StringWriter()
-        tableSerializer.Serialize(writer, alone)
-        AssertTwoConvenios(CType(tableSerializer.Deserialize(New StringReader(writer.ToString())), ConveniosDataSet.ConveniosDataTable))
+        AssertTwoConvenios(XmlSerializerRoundTrip(alone))
     End Sub
+
+    Private Shared Function XmlSerializerRoundTrip(Of T)(value As T) As T
+        Dim serializer As New XmlSerializer(GetType(T))
+        Dim writer As New StringWriter()
+        serializer.Serialize(writer, value)
+        Return CType(serializer.Deserialize(New StringReader(writer.ToString())), T)
+    End Function
 
     <Theory>
     <InlineData(SchemaSerializationMode.IncludeSchema, SerializationFormat.Xml)>
@@ -149,8 +149,8 @@ Public Class ConveniosDataSetTests
         Dim clone = CType(ds.Clone(), ConveniosDataSet)
         Assert.Equal(0, clone.Convenios.Count)
         Assert.Equal({clone.Convenios.ConvenioIdColumn}, clone.Convenios.PrimaryKey)
-        clone.Convenios.AddConveniosRow(1, "Norte", #1/1/2026#, #12/31/2026#, #1/2/2026#, Operador, 7, #1/3/2026#, Operador, 8)
-        Assert.Equal("Norte", clone.Convenios.FindByConvenioId(1).ConvenioNombre)
+        AddTwoConvenios(clone.Convenios)
+        AssertTwoConvenios(clone.Convenios)
     End Sub
 
     <Fact>
